@@ -31,6 +31,22 @@ Module Ayuda
     End Sub
 End Module
 
+' Each test starts with no registry key and no server, and closes the windows it opened.
+Public MustInherit Class Prueba
+    Implements IDisposable
+
+    Sub New()
+        Registro()
+        SinServidor()
+    End Sub
+
+    Sub Dispose() Implements IDisposable.Dispose
+        For Each abierto In Application.OpenForms.Cast(Of Form).ToList()
+            abierto.Dispose()
+        Next
+    End Sub
+End Class
+
 ' The program's server on this machine, reached as its proxy: every page answers, version.txt with the given text.
 Class Servidor
     Implements IDisposable

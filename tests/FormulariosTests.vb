@@ -1,17 +1,6 @@
 ' The options, about, update and messenger windows, opened as frmmain opens them where that does not wait on a modal dialog.
 Public Class FormulariosTests
-    Implements IDisposable
-
-    Sub New()
-        Registro()
-        SinServidor()
-    End Sub
-
-    Sub Dispose() Implements IDisposable.Dispose
-        For Each abierto In Application.OpenForms.Cast(Of Form).ToList()
-            abierto.Dispose()
-        Next
-    End Sub
+    Inherits Prueba
 
     Function Opciones() As Global.LorveLio.frmoptions
         Opciones = New Global.LorveLio.frmoptions

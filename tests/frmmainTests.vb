@@ -1,17 +1,6 @@
 ' One test a job of the main window, through frmmain as the program creates and joins it.
 Public Class frmmainTests
-    Implements IDisposable
-
-    Sub New()
-        Registro()
-        SinServidor()
-    End Sub
-
-    Sub Dispose() Implements IDisposable.Dispose
-        For Each abierto In Application.OpenForms.Cast(Of Form).ToList()
-            abierto.Dispose()
-        Next
-    End Sub
+    Inherits Prueba
 
     <Fact>
     Sub ArrancaEnLaEsquinaConElMenuEnLaBandeja()
