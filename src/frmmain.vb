@@ -7,7 +7,7 @@ Public Class frmmain
     
     Private Sub autoclose()
         Dim regkey As Microsoft.Win32.RegistryKey
-        regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\LorveLio", True)
+        regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\LorveLio")
         ' Only the exact string "True" turns auto-hide on. A missing key or any other value stops
         ' the 30 s countdown.
         If regkey IsNot Nothing AndAlso regkey.GetValue("autoclose") = "True" Then
@@ -15,6 +15,7 @@ Public Class frmmain
         Else
             Timer3.Enabled = False
         End If
+        If regkey IsNot Nothing Then regkey.Close()
     End Sub
     Private Sub setvineta()
 
@@ -23,7 +24,7 @@ Public Class frmmain
         On Error GoTo Err
         If IsConnected() = True Then
             Dim regkey As Microsoft.Win32.RegistryKey
-            regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\LorveLio", True)
+            regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\LorveLio")
             If Not regkey Is Nothing Then
                 ' An unknown or missing idioma value falls back to cast.html, the same page as
                 ' CAST.
@@ -135,6 +136,7 @@ ErrNoConnect:
     Private Sub opciones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opciones.Click
         Dim opciones As New frmoptions
         opciones.ShowDialog()
+        opciones.Dispose()
     End Sub
     Private Sub acercade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles acercade.Click
         frmabout.ShowDialog()
@@ -191,6 +193,7 @@ ErrNoConnect:
         Dim actualizar As New frmupdate
 
         actualizar.ShowDialog()
+        actualizar.Dispose()
     End Sub
     Private Sub NotifyIcon1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon1.DoubleClick
         If Me.Visible Then
