@@ -53,7 +53,7 @@ Public Class frmmain
         End If
 Err:
     End Sub
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmmain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' Errors raised inside setvineta are handled there and never reach this label.
@@ -160,14 +160,14 @@ ErrNoConnect:
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub frmmain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' Cursor offset from the window's top-left corner at the press. MouseMove keeps this
         ' offset while dragging the borderless window. Example: window at (100,200), press at
         ' (130,210), offset (30,10); cursor at (300,400) moves the window to (270,390).
         a = MousePosition.X - Me.Location.X
         b = MousePosition.Y - Me.Location.Y
     End Sub
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub frmmain_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             newPoint = MousePosition
             newPoint.X = newPoint.X - a
