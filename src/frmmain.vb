@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 Public Class frmmain
     Dim Desktop As System.Windows.Forms.Screen
     Dim newPoint As New Point
-    Dim a, b As Integer
+    Dim offsetx, offsety As Integer
     Dim topposition, leftposition As Integer
     
     Private Sub autoclose()
@@ -164,14 +164,14 @@ ErrNoConnect:
         ' Cursor offset from the window's top-left corner at the press. MouseMove keeps this
         ' offset while dragging the borderless window. Example: window at (100,200), press at
         ' (130,210), offset (30,10); cursor at (300,400) moves the window to (270,390).
-        a = MousePosition.X - Me.Location.X
-        b = MousePosition.Y - Me.Location.Y
+        offsetx = MousePosition.X - Me.Location.X
+        offsety = MousePosition.Y - Me.Location.Y
     End Sub
     Private Sub frmmain_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             newPoint = MousePosition
-            newPoint.X = newPoint.X - a
-            newPoint.Y = newPoint.Y - b
+            newPoint.X = newPoint.X - offsetx
+            newPoint.Y = newPoint.Y - offsety
             Me.Location = newPoint
         End If
     End Sub
