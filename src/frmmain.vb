@@ -58,20 +58,12 @@ Err:
 
         ' Errors raised inside setvineta are handled there and never reach this label.
         On Error GoTo ErrNoConnect
-        Dim w, h As Integer
-
         Dim rect As Rectangle = Screen.PrimaryScreen.Bounds
-
-        w = rect.Width
-
-        rect = Screen.PrimaryScreen.Bounds
-
-        h = rect.Height
 
         ' Bottom-right corner, 30 px above the bottom edge. Example: 1920x1080 screen and a
         ' 400x300 form give Left 1520, Top 750.
-        Me.Top = h - Me.Height - 30
-        Me.Left = w - Me.Width
+        Me.Top = rect.Height - Me.Height - 30
+        Me.Left = rect.Width - Me.Width
 
         domain = "http://www.vinetas-diarias.example/escritorio/vinetas/"
 
@@ -107,8 +99,6 @@ ErrNoConnect:
         Timer3.Enabled = False
     End Sub
     Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Dim heigth As Integer
-        heigth = Screen.PrimaryScreen.Bounds.Height
         ' A minimized window is not slid. The 30 s wait is re-armed instead, so the slide is tried
         ' again later.
         If Me.WindowState = FormWindowState.Minimized Then
@@ -117,7 +107,7 @@ ErrNoConnect:
         Else
             ' Moves down 2 px per 10 ms tick until the top edge passes the screen bottom. Example:
             ' 1080 px screen, Top 750, takes 166 ticks, about 1.7 s nominal.
-            If Me.Top > heigth Then
+            If Me.Top > Screen.PrimaryScreen.Bounds.Height Then
                 Me.Visible = False
                 ' Puts the window back at the spot saved during load, not where it was last
                 ' dragged, so the next show starts from the load-time corner.
