@@ -3,7 +3,7 @@ Public Class frmabout
     Private Sub frmabout_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the designer text "sysinfo"; the CRLF puts the user and the OS on separate
         ' lines.
-        lblinfo.Text = "Usuario: " + SystemInformation.UserName + Chr(13) + Chr(10) + "S.O.: " + Environment.OSVersion.VersionString
+        lblinfo.Text = "Usuario: " + SystemInformation.UserName + vbCrLf + "S.O.: " + Environment.OSVersion.VersionString
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
